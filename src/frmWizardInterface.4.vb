@@ -243,6 +243,62 @@ Partial Friend Class frmWizardInterface
 
 
 
+    ''' <summary>
+    ''' Writes the package files for the chosen standard into the course folder, after deleting
+    ''' those of an earlier package. With blnManifestOnly True only the manifest (for AICC, its four
+    ''' files) is written: no metadata, no schema files and no zip.
+    ''' </summary>
+    Public Sub createPackage(ByVal blnManifestOnly As Boolean)
+
+        Dim strEd As String
+        Dim strXSDFolder As String = ""
+
+        writeDebugLog("createPackage : " & g_sScormVersion & " in " & g_sCourseLocation)
+        lblZipProgress.Text = g_global_clearPreviousCourseData
+        For Each strFile As String In g_delete_aryFileToDelete
+            If strFile.EndsWith(".xsd") Then lblZipProgress.Text = g_global_del_xsd
+            If File.Exists(g_sCourseLocation & "\" & strFile) Then
+                File.Delete(g_sCourseLocation & "\" & strFile)
+            End If
+        Next
+
+        lblZipProgress.Text = g_global_create_scorm_files
+        If g_bIsAicc Then
+            createAICCFiles()
+        ElseIf g_bIsSCORM12 Then
+            If Not blnManifestOnly Then writeToFile(g_sCourseLocation & "\courseMetadata.xml", fillMetadataTemplate())
+            writeToFile(g_sCourseLocation & "\imsmanifest.xml", fillManifestTemplate())
+            strXSDFolder = g_strXSD12Folder
+        Else
+            ' "1" is the 2nd edition, whose manifest names CAM 1.3.
+            If g_bIsSCORM2004_4th Then
+                strEd = "4"
+                strXSDFolder = g_strXSD2004_3Folder
+            ElseIf g_bIsSCORM2004_3rd Then
+                strEd = "3"
+                strXSDFolder = g_strXSD2004_3Folder
+            Else
+                strEd = "1"
+                strXSDFolder = g_strXSD2004_2Folder
+            End If
+            If Not blnManifestOnly Then writeToFile(g_sCourseLocation & "\courseMetadata.xml", fillMetadataTemplate2004(strEd))
+            writeToFile(g_sCourseLocation & "\imsmanifest.xml", fillManifestTemplate2004(strEd))
+        End If
+
+        If Not blnManifestOnly Then
+            If strXSDFolder <> "" Then
+                lblZipProgress.Text = If(g_bIsSCORM12, g_global_add_xsd_12, g_global_add_xsd_04)
+                For Each strXSD As String In Directory.GetFiles(strXSDFolder)
+                    File.Copy(strXSD, g_sCourseLocation & "\" & Path.GetFileName(strXSD), True)
+                Next
+            End If
+            zipUp()
+        End If
+
+        lblZipProgress.Text = g_global_package_complete
+
+    End Sub
+
     Public Sub zipUp()
 
         Dim zipFile As String

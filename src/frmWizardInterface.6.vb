@@ -89,6 +89,18 @@ Partial Friend Class frmWizardInterface
         System.Diagnostics.Process.Start("http://www.vendor.example")
 
     End Sub
+
+    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+        System.Diagnostics.Process.Start(LinkLabel6.Text)
+    End Sub
+
+    Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
+        System.Diagnostics.Process.Start(g_links_help_links)
+    End Sub
+
+    Private Sub lblUpdateLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblUpdateLink.LinkClicked
+        System.Diagnostics.Process.Start(g_links_news_updates_link)
+    End Sub
     Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
@@ -238,7 +250,7 @@ Partial Friend Class frmWizardInterface
         'check if same sco is being added twice
         Dim i As Integer
         For i = 0 To lstMultiSco.Items.Count - 1
-            If txtCourseIndex.Text = lstMultiSco.Items.Item(i) Then
+            If txtCourseIndex.Text = lstMultiSco_href.Items.Item(i) Then
                 System.Windows.Forms.MessageBox.Show("You cannot add the same SCO twice to the list.")
                 Exit Sub
             End If
@@ -279,6 +291,30 @@ Partial Friend Class frmWizardInterface
                 g_objSCOCollection.Update(lstSCOSettings.SelectedItem.ToString, lblSCOHref.Text, g_sProjectName, txtDataFromLMS.Text, txtTitle.Text, txtParameters.Text, strPassingScore, cboTimeLimitAction.Text, lstSCOSettings.SelectedIndex)
             End If
         End If
+    End Sub
+
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+        saveSCOData()
+    End Sub
+
+    ''' <summary>
+    ''' The visible href list lies over lstSCOSettings, which holds the activity ids of the same rows.
+    ''' </summary>
+    Private Sub lstSCOSettings_href_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstSCOSettings_href.SelectedIndexChanged
+        lstSCOSettings.SelectedIndex = lstSCOSettings_href.SelectedIndex
+    End Sub
+
+    Private Sub lstSCOSettings_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstSCOSettings.SelectedIndexChanged
+        If lstSCOSettings.SelectedIndex = -1 Then Exit Sub
+
+        Dim strActivityId As String = lstSCOSettings.SelectedItem.ToString
+        lstSCOSettings_href.SelectedIndex = lstSCOSettings.SelectedIndex
+        lblSCOHref.Text = g_objSCOCollection.LookUpByActivityId(strActivityId, "href")
+        txtTitle.Text = g_objSCOCollection.LookUpByActivityId(strActivityId, "title")
+        txtDataFromLMS.Text = g_objSCOCollection.LookUpByActivityId(strActivityId, "datafromlms")
+        txtParameters.Text = g_objSCOCollection.LookUpByActivityId(strActivityId, "parameters")
+        txtPassingScore.Text = g_objSCOCollection.LookUpByActivityId(strActivityId, "passingscore")
+        cboTimeLimitAction.Text = g_objSCOCollection.LookUpByActivityId(strActivityId, "timelimitaction")
     End Sub
 
     ''' <summary>
@@ -352,7 +388,7 @@ Partial Friend Class frmWizardInterface
 
         ' The stored path is relative to the course folder. For a folder "C:\c",
         ' "C:\c\pages\index.html" becomes "pages\index.html".
-        txtCourseIndex.Text = Replace(strIndex, txtCourseDir.Text & "\", "")
+        txtCourseIndex.Text = Replace(strIndex, txtCourseDir.Text & IO.Path.DirectorySeparatorChar, "")
 
         ' In multi-page mode the chosen page is also appended to the page list immediately.
         If RadioButton2.Checked = True Then
@@ -373,6 +409,10 @@ errHandler:                              ' Error-handling routine.
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
         MessageBox.Show(g_global_what_is_SCORM_4_ed, g_global_SCORM_selection, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        MessageBox.Show(g_global_what_is_AICC, g_global_SCORM_selection, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     ''' <summary>
@@ -664,6 +704,34 @@ errHandler:                              ' Error-handling routine.
 
     End Function
 
+    ''' <summary>
+    ''' Writes data\<project>\.project: the 14 children of "course" in the order that
+    ''' importProjectFile reads them.
+    ''' </summary>
+    Public Sub dumpGlobalsToXML()
+        Dim settings As New Xml.XmlWriterSettings
+        settings.Indent = True
+
+        Using writer As Xml.XmlWriter = Xml.XmlWriter.Create(My.Application.Info.DirectoryPath & "\data\" & g_sProjectName & "\.project", settings)
+            writer.WriteStartElement("course")
+            writer.WriteElementString("title", g_sCourseTitle)
+            writer.WriteElementString("description", g_sCourseDescription)
+            writer.WriteElementString("keywords", g_sCourseKeywords)
+            writer.WriteElementString("location", g_sCourseLocation)
+            writer.WriteElementString("index", g_sCourseIndex)
+            writer.WriteElementString("scorm12", g_bIsSCORM12.ToString)
+            writer.WriteElementString("scorm2004", g_bIsSCORM2004.ToString)
+            writer.WriteElementString("scorm2004_3rd", g_bIsSCORM2004_3rd.ToString)
+            writer.WriteElementString("scorm2004_4th", g_bIsSCORM2004_4th.ToString)
+            writer.WriteElementString("manifestident", g_sManifestIdent)
+            writer.WriteElementString("scotype", g_sScormType)
+            writer.WriteElementString("packagetype", g_sPackageType)
+            writer.WriteElementString("loadscolist", RadioButton2.Checked.ToString)
+            writer.WriteElementString("aicc", g_bIsAicc.ToString)
+            writer.WriteEndElement()
+        End Using
+    End Sub
+
     Private Sub lnkCreateNewSSPProject_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkCreateNewSSPProject.LinkClicked
         initVars(False)
         ' InputBox returns "" on Cancel as well as on empty input, and both stop here.
@@ -715,6 +783,23 @@ errHandler:                              ' Error-handling routine.
 
     End Sub
 
+
+    ''' <summary>
+    ''' Writes the manifest from the current values and opens it (for AICC, the .crs file).
+    ''' </summary>
+    Private Sub lblLaunchManifest_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblLaunchManifest.LinkClicked
+        setVars()
+        createPackage(True)
+        System.Diagnostics.Process.Start(IO.Path.Combine(g_sCourseLocation, If(g_bIsAicc, "myCourse.crs", "imsmanifest.xml")))
+    End Sub
+
+    Private Sub btnJumpToTabModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJumpToTabModify.Click
+        tabMainDialog.SelectedIndex = 5
+    End Sub
+
+    Private Sub btnJumpToTabAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJumpToTabAdd.Click
+        tabMainDialog.SelectedIndex = 4
+    End Sub
 
     Private Sub lnkImportManifest_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkImportManifest.LinkClicked
         picCheckMark.Location = New Point(398, 62)

@@ -169,6 +169,7 @@ Partial Friend Class frmWizardInterface
     Private g_global_what_is_SCORM_3_ed As String
     Private g_global_what_is_SCORM_2_ed As String
     Private g_global_what_is_SCORM_12_ed As String
+    Private g_global_what_is_AICC As String
     Private g_global_SCORM_selection As String
     Private g_global_select_folder As String
     Private g_global_invalid_command As String

@@ -1,0 +1,10 @@
+''' <summary>
+''' Shows the product name and version while the wizard starts.
+''' </summary>
+Public Class frmSplash
+
+    Private Sub frmSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        lblVersion.Text = "Version " & My.Application.Info.Version.ToString()
+    End Sub
+
+End Class
