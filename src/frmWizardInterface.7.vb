@@ -99,7 +99,7 @@ Partial Friend Class frmWizardInterface
         txtCourseKeywords.Text = ""
         txtCourseDir.Text = ""
         txtCourseIndex.Text = ""
-        txtManifestIdent.Text = "MANIFEST-" & System.Guid.NewGuid.ToString()
+        txtManifestIdent.Text = "MANIFEST" & System.Guid.NewGuid.ToString("N")
         cboScoType.SelectedIndex = -1
         cboPackageType.SelectedIndex = -1
         optScorm2004.Checked = True

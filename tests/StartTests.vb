@@ -1,0 +1,145 @@
+Imports System.Net
+Imports System.Net.Sockets
+
+''' <summary>
+''' J1 start, J2 welcome links, J3 update check, J15 debug log, J16 lightbox, J17 error messages.
+''' </summary>
+Public Class StartTests
+
+    <Fact>
+    Public Sub StartShowsTheWizardOnItsFirstTabWithCaptionsAndVersion()
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & ProxyPort)
+        SSP.My.MyProject.Forms.frmWizardInterface = Nothing
+        SSP.My.MyProject.Forms.frmPurchase.Show()
+        Application.DoEvents()
+
+        Dim wizard As SSP.frmWizardInterface = SSP.My.MyProject.Forms.frmWizardInterface
+        Assert.True(wizard.Visible)
+        Assert.False(SSP.My.MyProject.Forms.frmSplash.Visible)
+        Assert.False(SSP.My.MyProject.Forms.frmPurchase.Visible)
+        Assert.Equal(0, wizard.tabMainDialog.SelectedIndex)
+        For Each button As Button In {wizard.cmdNext, wizard.cmdBack, wizard.cmdCancel, wizard.cmdFinish}
+            Assert.NotEqual("N/A", button.Text)
+            Assert.NotEqual("", button.Text)
+        Next
+        Assert.Contains(GetType(SSP.SCO).Assembly.GetName().Version.ToString(), wizard.lblVersion.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Mono here never hands an address to xdg-open; it runs it as a program found on PATH. So
+    ''' each address gets a recorder at the path Mono looks for, which writes down what it was.
+    ''' </summary>
+    <Fact>
+    Public Sub WelcomeLinksOpenTheirAddresses()
+        Dim wizard As SSP.frmWizardInterface = NewWizard()
+        Dim recorders As String = Path.Combine(Path.GetTempPath(), "ssp-open-" & Guid.NewGuid().ToString("N"))
+        Dim log As String = Path.Combine(recorders, "opened.log")
+        Dim addresses As String() = {"http://www.vendor.example", "http://www.vendor.example/ssp_help.php", "http://www.vendor.example/ssp_news.php"}
+        For Each address As String In addresses
+            ' The bare site and the pages under it need two PATH folders: one name is a file, the other a folder.
+            Dim recorder As String = Path.Combine(recorders, If(address.EndsWith(".php"), "pages", "site"), address.Replace("//", "/"))
+            Directory.CreateDirectory(Path.GetDirectoryName(recorder))
+            IO.File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo " & address & " >> " & log & vbLf)
+            Process.Start("chmod", "+x " & recorder).WaitForExit()
+        Next
+        Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(recorders, "site") & ":" & Path.Combine(recorders, "pages") & ":" & oldPath)
+        Try
+            For Each handler As String In {"LinkLabel6_LinkClicked", "LinkLabel7_LinkClicked", "lblUpdateLink_LinkClicked", "PictureBox1_Click"}
+                Invoke(wizard, handler)
+            Next
+            Threading.Thread.Sleep(500)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+
+        Assert.Equal({addresses(0), addresses(0), addresses(1), addresses(2)}, IO.File.ReadAllLines(log).OrderBy(Function(line) line))
+    End Sub
+
+    <Theory>
+    <InlineData("9.9.9.9", "New Version Available|There is a new version of the Simple SCORM Packager: Version 9.9.9.9" & vbCr & "Would you like to download this new version?")>
+    <InlineData("current", Nothing)>
+    <InlineData("Error: unknown product ssp", "|Error: unknown product ssp")>
+    <InlineData(Nothing, Nothing)>
+    Public Sub UpdateCheckAtStartAsksOnlyForAnotherVersion(ByVal reply As String, ByVal expected As String)
+        Dim listener As TcpListener = Nothing
+        If reply IsNot Nothing Then
+            listener = StartUpdateServer(If(reply = "current", GetType(SSP.SCO).Assembly.GetName().Version.ToString(), reply))
+        End If
+        Dim wizard As SSP.frmWizardInterface = Nothing
+        Try
+            Dim dialogs As List(Of String) = WithDialogs(Sub() wizard = NewWizard(), Function(dialog) DialogResult.No)
+            Assert.Equal(If(expected Is Nothing, New String() {}, {expected}), dialogs)
+        Finally
+            If listener IsNot Nothing Then listener.Stop()
+        End Try
+        Assert.True(wizard.Visible)
+        Assert.Equal(0, wizard.tabMainDialog.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub DebugLogIsWrittenBesideTheProgram()
+        Dim wizard As SSP.frmWizardInterface = NewWizard()
+        Dim marker As String = "marker " & Guid.NewGuid().ToString()
+        wizard.writeDebugLog(marker)
+        Assert.Contains(marker, IO.File.ReadAllText(Path.Combine(ProgramDir, "debug_log.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub LightboxIsARoundedGradientBox()
+        Dim wizard As SSP.frmWizardInterface = NewWizard()
+        Dim box As SSP.lightbox = wizard.lightbox
+        Dim picture As New Bitmap(box.Width, box.Height)
+        box.DrawToBitmap(picture, New Rectangle(0, 0, box.Width, box.Height))
+
+        ' Outside the rounded corner the wizard's white shows; inside, green from LimeGreen at the
+        ' top to ForestGreen at the bottom, outlined in black.
+        Assert.Equal(Color.White.ToArgb(), picture.GetPixel(1, 1).ToArgb())
+        Dim top As Color = picture.GetPixel(box.Width \ 2, 3)
+        Dim bottom As Color = picture.GetPixel(box.Width \ 2, box.Height - 5)
+        Assert.InRange(CInt(top.G), 180, 205)
+        Assert.InRange(CInt(bottom.G), 139, 160)
+        Assert.True(top.R < 60 And bottom.R < 60)
+        Assert.True(picture.GetPixel(box.Width \ 2, 0).G < 100)
+    End Sub
+
+    <Fact>
+    Public Sub ErrorMessageNamesTheErrorAndTheCaller()
+        Dim name As Object = "exportSCOList"
+        Dim dialogs As List(Of String) = Nothing
+        Try
+            Err.Raise(53)
+        Catch
+            dialogs = WithDialogs(Sub() SSP.mChkError.handleError(name))
+        End Try
+        Assert.Equal({"Error53|File Not found in exportSCOList"}, dialogs)
+        Assert.Equal("in exportSCOList", name)
+
+        Err.Clear()
+        Assert.Empty(WithDialogs(Sub() SSP.mChkError.handleError(name)))
+    End Sub
+
+    ''' <summary>
+    ''' Answers one update check on the proxy port with the given text.
+    ''' </summary>
+    Private Function StartUpdateServer(ByVal reply As String) As TcpListener
+        Dim listener As New TcpListener(IPAddress.Loopback, ProxyPort)
+        listener.Start()
+        Threading.Tasks.Task.Run(Sub()
+                                     Using client As TcpClient = listener.AcceptTcpClient(), stream As NetworkStream = client.GetStream()
+                                         Dim reader As New StreamReader(stream)
+                                         Dim length As Integer = 0
+                                         Dim line As String = reader.ReadLine()
+                                         Do While line <> ""
+                                             line = reader.ReadLine()
+                                             If line.StartsWith("Content-Length:") Then length = Integer.Parse(line.Substring(15).Trim())
+                                         Loop
+                                         reader.ReadBlock(New Char(length - 1) {}, 0, length)
+                                         Dim answer As Byte() = Text.Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & "Content-Length: " & reply.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf & reply)
+                                         stream.Write(answer, 0, answer.Length)
+                                     End Using
+                                 End Sub)
+        Return listener
+    End Function
+
+End Class
