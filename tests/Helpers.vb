@@ -58,11 +58,13 @@ Friend Module Helpers
     End Function
 
     ''' <summary>
-    ''' Answers an input box with the given text.
+    ''' Answers an input box with the given text, and any other dialog with OK.
     ''' </summary>
     Friend Function Typing(ByVal text As String) As Func(Of Form, DialogResult)
         Return Function(dialog)
-                   dialog.Controls.OfType(Of TextBox)().First().Text = text
+                   For Each box As TextBox In dialog.Controls.OfType(Of TextBox)()
+                       box.Text = text
+                   Next
                    Return DialogResult.OK
                End Function
     End Function
@@ -81,10 +83,12 @@ Friend Module Helpers
     End Function
 
     ''' <summary>
-    ''' A new project, made with "Create a New SSP Project"; returns its name.
+    ''' A new project, made on the wizard's second tab with "Create a New SSP Project"; returns
+    ''' its name.
     ''' </summary>
     Friend Function NewProject(ByVal wizard As SSP.frmWizardInterface) As String
         Dim name As String = "test-" & Guid.NewGuid().ToString("N")
+        If wizard.tabMainDialog.SelectedIndex = 0 Then wizard.cmdNext.PerformClick()
         WithDialogs(Sub() Invoke(wizard, "lnkCreateNewSSPProject_LinkClicked"), Typing(name))
         Return name
     End Function
