@@ -101,6 +101,7 @@ Partial Friend Class frmWizardInterface
     Private Sub lblUpdateLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblUpdateLink.LinkClicked
         System.Diagnostics.Process.Start(g_links_news_updates_link)
     End Sub
+
     Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
@@ -705,7 +706,7 @@ errHandler:                              ' Error-handling routine.
     End Function
 
     ''' <summary>
-    ''' Writes data\<project>\.project: the 14 children of "course" in the order that
+    ''' Writes data\&lt;project&gt;\.project: the 14 children of "course" in the order that
     ''' importProjectFile reads them.
     ''' </summary>
     Public Sub dumpGlobalsToXML()

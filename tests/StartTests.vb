@@ -23,6 +23,12 @@ Public Class StartTests
             Assert.NotEqual("", button.Text)
         Next
         Assert.Contains(GetType(SSP.SCO).Assembly.GetName().Version.ToString(), wizard.lblVersion.Text)
+
+        ' Closing the wizard closes the start form and the splash, which ends the program.
+        Dim start As Form = SSP.My.MyProject.Forms.frmPurchase
+        Dim splash As Form = SSP.My.MyProject.Forms.frmSplash
+        wizard.Close()
+        Assert.True(start.IsDisposed And splash.IsDisposed)
     End Sub
 
     ''' <summary>
