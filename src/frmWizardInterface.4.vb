@@ -152,9 +152,9 @@ Partial Friend Class frmWizardInterface
             sDEVCSV = sDEVCSV & g_sQuoteMark & "A1" & g_sQuoteMark & "," & g_sQuoteMark & g_sCourseTitle & g_sQuoteMark & "," & g_sQuoteMark & g_sCourseDescription & g_sQuoteMark & "," & g_sQuoteMark & "{" & sNewGUID & "}" & g_sQuoteMark & vbCrLf
 
             'Create output string of AU/block
-            sCOUAUSTR = g_sQuoteMark & "Block" & g_sQuoteMark & ",Member" & g_sQuoteMark & vbCrLf
+            sCOUAUSTR = g_sQuoteMark & "Block" & g_sQuoteMark & "," & g_sQuoteMark & "Member" & g_sQuoteMark & vbCrLf
             'Create course structure nodes string
-            sCOUAUSTR = sCOUAUSTR & g_sQuoteMark & "root" & g_sQuoteMark & ",A1" & g_sQuoteMark & vbCrLf
+            sCOUAUSTR = sCOUAUSTR & g_sQuoteMark & "root" & g_sQuoteMark & "," & g_sQuoteMark & "A1" & g_sQuoteMark & vbCrLf
 
             'Create the myCourse.crs file
             sCOUCSV = sCOUCSV & "[Course]" & vbCrLf

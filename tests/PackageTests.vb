@@ -99,6 +99,14 @@ Public Class PackageTests
         Assert.Contains("""Root"",""A0"",""A1""", IO.File.ReadAllText(Path.Combine(course, "myCourse.cst")))
         Assert.Contains("Total_AUs = 2", IO.File.ReadAllText(Path.Combine(course, "myCourse.crs")))
         Assert.False(IO.File.Exists(Path.Combine(course, "imsmanifest.xml")))
+
+        ' A single-SCO course is one AU, launched from the index page.
+        wizard.RadioButton1.Checked = True
+        wizard.txtCourseIndex.Text = "index.html"
+        wizard.setVars()
+        wizard.createPackage(False)
+        Assert.Contains("""index.html""", IO.File.ReadAllLines(Path.Combine(course, "myCourse.au"))(1))
+        Assert.Equal({"""Block"",""Member""", """root"",""A1"""}, IO.File.ReadAllLines(Path.Combine(course, "myCourse.cst")).Select(Function(line) line.TrimStart(ChrW(&HFEFF))))
     End Sub
 
     <Fact>
