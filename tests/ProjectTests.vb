@@ -62,16 +62,11 @@ Public Class ProjectTests
         wizard = NewWizard()
         wizard.cmdNext.PerformClick()
         Dim dialogs As List(Of String) = WithDialogs(Sub() Invoke(wizard, "lnkImportSSPProject_LinkClicked"),
-                                                     Function(dialog)
-                                                         Dim viewer As SSP.frmProjectViewer = TryCast(dialog, SSP.frmProjectViewer)
-                                                         If viewer Is Nothing Then Return DialogResult.OK
-                                                         viewer.BeginInvoke(New MethodInvoker(Sub()
-                                                                                                  viewer.btnOpen.PerformClick()
-                                                                                                  viewer.lstProjects.SelectedItem = name
-                                                                                                  viewer.btnOpen.PerformClick()
-                                                                                              End Sub))
-                                                         Return DialogResult.None
-                                                     End Function)
+                                                     InViewer(Sub(viewer)
+                                                                  viewer.btnOpen.PerformClick()
+                                                                  viewer.lstProjects.SelectedItem = name
+                                                                  viewer.btnOpen.PerformClick()
+                                                              End Sub, DialogResult.OK))
         Assert.Contains("Selection|Select a project to open.", dialogs)
         Assert.Equal("Fractions", wizard.txtCourseTitle.Text)
         Assert.Equal("math, fractions", wizard.txtCourseKeywords.Text)
@@ -82,18 +77,13 @@ Public Class ProjectTests
         Assert.True(wizard.picCheckMark.Visible)
 
         dialogs = WithDialogs(Sub() Invoke(wizard, "lnkImportSSPProject_LinkClicked"),
-                              Function(dialog)
-                                  Dim viewer As SSP.frmProjectViewer = TryCast(dialog, SSP.frmProjectViewer)
-                                  If viewer Is Nothing Then Return DialogResult.Yes
-                                  viewer.BeginInvoke(New MethodInvoker(Sub()
-                                                                           viewer.btnDelete.PerformClick()
-                                                                           viewer.lstProjects.SelectedItem = name
-                                                                           viewer.btnDelete.PerformClick()
-                                                                           Assert.DoesNotContain(name, viewer.lstProjects.Items.Cast(Of String)())
-                                                                           viewer.Close()
-                                                                       End Sub))
-                                  Return DialogResult.None
-                              End Function)
+                              InViewer(Sub(viewer)
+                                           viewer.btnDelete.PerformClick()
+                                           viewer.lstProjects.SelectedItem = name
+                                           viewer.btnDelete.PerformClick()
+                                           Assert.DoesNotContain(name, viewer.lstProjects.Items.Cast(Of String)())
+                                           viewer.Close()
+                                       End Sub, DialogResult.Yes))
         Assert.Contains("Selection|Select a project to delete.", dialogs)
         Assert.Contains("Delete Project|Delete the project " & name & "?", dialogs)
         Assert.False(Directory.Exists(ProjectDir(name)))
@@ -176,6 +166,19 @@ Public Class ProjectTests
         Assert.Equal({"|You cannot add the same SCO twice to the list."}, dialogs)
         Assert.Equal({"a.html"}, PageOrder(wizard))
     End Sub
+
+    ''' <summary>
+    ''' Takes the steps in Manage SSP Projects once it is open (their own message boxes are
+    ''' answered with otherDialogs).
+    ''' </summary>
+    Private Function InViewer(ByVal steps As Action(Of SSP.frmProjectViewer), ByVal otherDialogs As DialogResult) As Func(Of Form, DialogResult)
+        Return Function(dialog)
+                   Dim viewer As SSP.frmProjectViewer = TryCast(dialog, SSP.frmProjectViewer)
+                   If viewer Is Nothing Then Return otherDialogs
+                   viewer.BeginInvoke(New MethodInvoker(Sub() steps(viewer)))
+                   Return DialogResult.None
+               End Function
+    End Function
 
     ''' <summary>
     ''' The pages' hrefs in the order that the package will list them.
