@@ -307,7 +307,7 @@ Partial Friend Class frmWizardInterface
                         If ret = System.Windows.Forms.DialogResult.Yes Then
                             ' The version text is escaped so that it cannot alter the query
                             ' string.
-                            Process.Start("http://updates.example/download.php?prog=ssp-" & Uri.EscapeDataString(.XMLResponse))
+                            openDocument("http://updates.example/download.php?prog=ssp-" & Uri.EscapeDataString(.XMLResponse))
                         End If
                     Else
                         If showNoUpdateDialog Then

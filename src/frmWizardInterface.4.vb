@@ -42,7 +42,7 @@ Partial Friend Class frmWizardInterface
         'myCourse.AU
         sAUCSV = g_sQuoteMark & "System_ID" & g_sQuoteMark & "," & g_sQuoteMark & "type" & g_sQuoteMark & "," & g_sQuoteMark & "command_line" & g_sQuoteMark & "," & g_sQuoteMark & "Max_Time_Allowed" & g_sQuoteMark & "," & g_sQuoteMark & "time_limit_action" & g_sQuoteMark & "," & g_sQuoteMark & "Max_Score" & g_sQuoteMark & "," & g_sQuoteMark & "Core_Vendor" & g_sQuoteMark & "," & g_sQuoteMark & "System_Vendor" & g_sQuoteMark & "," & g_sQuoteMark & "File_name" & g_sQuoteMark & "," & g_sQuoteMark & "Mastery_Score" & g_sQuoteMark & "," & g_sQuoteMark & "Web_Launch" & g_sQuoteMark & "," & g_sQuoteMark & "AU_Password" & g_sQuoteMark & vbCrLf
         'myCourse.des
-        sDEVCSV = g_sQuoteMark & "System_ID" & g_sQuoteMark & "," & g_sQuoteMark & "Title" & g_sQuoteMark & "," & g_sQuoteMark & "Description" & g_sQuoteMark & "," & g_sQuoteMark & "Developer_ID" & vbCrLf
+        sDEVCSV = g_sQuoteMark & "System_ID" & g_sQuoteMark & "," & g_sQuoteMark & "Title" & g_sQuoteMark & "," & g_sQuoteMark & "Description" & g_sQuoteMark & "," & g_sQuoteMark & "Developer_ID" & g_sQuoteMark & vbCrLf
         'myCourse.crs
         sCOUCSV = ""
         'myCourse.cst

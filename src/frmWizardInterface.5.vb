@@ -632,6 +632,18 @@ Partial Friend Class frmWizardInterface
 writeDebugLog_error:
     End Sub
 
+    ''' <summary>
+    ''' Opens an address or a document with the program the system has for it. On Unix that is
+    ''' xdg-open, which Mono's shell-execute does not reach by itself.
+    ''' </summary>
+    Private Sub openDocument(ByVal strTarget As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & strTarget & """")
+        Else
+            Process.Start(strTarget)
+        End If
+    End Sub
+
     '* Title: Stack routines                                         *
     Public Sub spush(ByRef ArrayName() As String, ByRef Element As String)
 

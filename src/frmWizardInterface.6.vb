@@ -86,20 +86,20 @@ Partial Friend Class frmWizardInterface
 
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example")
+        openDocument("http://www.vendor.example")
 
     End Sub
 
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
-        System.Diagnostics.Process.Start(LinkLabel6.Text)
+        openDocument(LinkLabel6.Text)
     End Sub
 
     Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
-        System.Diagnostics.Process.Start(g_links_help_links)
+        openDocument(g_links_help_links)
     End Sub
 
     Private Sub lblUpdateLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblUpdateLink.LinkClicked
-        System.Diagnostics.Process.Start(g_links_news_updates_link)
+        openDocument(g_links_news_updates_link)
     End Sub
 
     Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -791,7 +791,7 @@ errHandler:                              ' Error-handling routine.
     Private Sub lblLaunchManifest_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblLaunchManifest.LinkClicked
         setVars()
         createPackage(True)
-        System.Diagnostics.Process.Start(IO.Path.Combine(g_sCourseLocation, If(g_bIsAicc, "myCourse.crs", "imsmanifest.xml")))
+        openDocument(IO.Path.Combine(g_sCourseLocation, If(g_bIsAicc, "myCourse.crs", "imsmanifest.xml")))
     End Sub
 
     Private Sub btnJumpToTabModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJumpToTabModify.Click

@@ -104,6 +104,30 @@ Friend Module Helpers
         Next
     End Sub
 
+    ''' <summary>
+    ''' Runs action with a recorder named xdg-open first on PATH; returns what it was asked to
+    ''' open, once count targets have arrived or five seconds have passed.
+    ''' </summary>
+    Friend Function Opened(ByVal count As Integer, ByVal action As Action) As String()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "ssp-open-" & Guid.NewGuid().ToString("N"))
+        Dim log As String = Path.Combine(folder, "opened.log")
+        Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(Path.Combine(folder, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" >> " & log & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(folder, "xdg-open")).WaitForExit()
+        Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & oldPath)
+        Try
+            action()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+        Dim waited As Stopwatch = Stopwatch.StartNew()
+        Do While If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0) < count And waited.ElapsedMilliseconds < 5000
+            Threading.Thread.Sleep(50)
+        Loop
+        Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), New String() {})
+    End Function
+
     Friend Function ProjectDir(ByVal name As String) As String
         Return Path.Combine(ProgramDir, "data", name)
     End Function

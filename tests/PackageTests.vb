@@ -95,7 +95,9 @@ Public Class PackageTests
         Assert.StartsWith("""A0""", units(1))
         Assert.Contains("""a.html""", units(1))
         Assert.Contains("""b.html""", units(2))
-        Assert.Equal(3, IO.File.ReadAllLines(Path.Combine(course, "myCourse.des")).Length)
+        Dim descriptions As String() = IO.File.ReadAllLines(Path.Combine(course, "myCourse.des"))
+        Assert.Equal(3, descriptions.Length)
+        Assert.Equal("""System_ID"",""Title"",""Description"",""Developer_ID""", descriptions(0).TrimStart(ChrW(&HFEFF)))
         Assert.Contains("""Root"",""A0"",""A1""", IO.File.ReadAllText(Path.Combine(course, "myCourse.cst")))
         Assert.Contains("Total_AUs = 2", IO.File.ReadAllText(Path.Combine(course, "myCourse.crs")))
         Assert.False(IO.File.Exists(Path.Combine(course, "imsmanifest.xml")))
@@ -132,8 +134,7 @@ Public Class PackageTests
     End Sub
 
     ''' <summary>
-    ''' The launch link writes the manifest alone and hands its path to Process.Start; Mono here
-    ''' runs that path as a program, which a manifest is not.
+    ''' The launch link writes the manifest alone and opens it.
     ''' </summary>
     <Fact>
     Public Sub LaunchLinkWritesTheManifestAndJumpsGoToTheirTabs()
@@ -141,13 +142,12 @@ Public Class PackageTests
         Dim wizard As SSP.frmWizardInterface = CourseWizard(course)
         wizard.tabMainDialog.SelectedIndex = 6
 
-        Dim opening As Exception = Record.Exception(Sub() Invoke(wizard, "lblLaunchManifest_LinkClicked"))
+        Assert.Equal({Path.Combine(course, "imsmanifest.xml")}, Opened(1, Sub() Invoke(wizard, "lblLaunchManifest_LinkClicked")))
         Dim manifest As XmlDocument = LoadXml(course, "imsmanifest.xml")
         Assert.Equal("CAM 1.3", manifest.SelectSingleNode("//cp:schemaversion", Namespaces(manifest)).InnerText)
         Assert.False(IO.File.Exists(Path.Combine(course, "courseMetadata.xml")))
         Assert.Empty(Directory.GetFiles(course, "*.xsd"))
         Assert.Empty(Directory.GetFiles(course, "*.zip"))
-        If opening IsNot Nothing Then Assert.Equal(5, CType(opening.InnerException, ComponentModel.Win32Exception).NativeErrorCode)
 
         Invoke(wizard, "btnJumpToTabModify_Click")
         Assert.Equal(5, wizard.tabMainDialog.SelectedIndex)

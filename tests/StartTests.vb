@@ -31,37 +31,23 @@ Public Class StartTests
         Assert.True(start.IsDisposed And splash.IsDisposed)
     End Sub
 
-    ''' <summary>
-    ''' Mono here never hands an address to xdg-open; it runs it as a program found on PATH. So
-    ''' each address gets a recorder at the path Mono looks for, which writes down what it was.
-    ''' </summary>
     <Fact>
     Public Sub WelcomeLinksOpenTheirAddresses()
         Dim wizard As SSP.frmWizardInterface = NewWizard()
-        Dim recorders As String = Path.Combine(Path.GetTempPath(), "ssp-open-" & Guid.NewGuid().ToString("N"))
-        Dim log As String = Path.Combine(recorders, "opened.log")
-        Dim addresses As String() = {"http://www.vendor.example", "http://www.vendor.example/ssp_help.php", "http://www.vendor.example/ssp_news.php"}
-        For Each address As String In addresses
-            ' The bare site and the pages under it need two PATH folders: one name is a file, the other a folder.
-            Dim recorder As String = Path.Combine(recorders, If(address.EndsWith(".php"), "pages", "site"), address.Replace("//", "/"))
-            Directory.CreateDirectory(Path.GetDirectoryName(recorder))
-            IO.File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo " & address & " >> " & log & vbLf)
-            Process.Start("chmod", "+x " & recorder).WaitForExit()
-        Next
-        Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", Path.Combine(recorders, "site") & ":" & Path.Combine(recorders, "pages") & ":" & oldPath)
-        Try
-            For Each handler As String In {"LinkLabel6_LinkClicked", "LinkLabel7_LinkClicked", "lblUpdateLink_LinkClicked", "PictureBox1_Click"}
-                Invoke(wizard, handler)
-            Next
-            Threading.Thread.Sleep(500)
-        Finally
-            Environment.SetEnvironmentVariable("PATH", oldPath)
-        End Try
+        Dim targets As String() = Opened(4, Sub()
+                                             For Each handler As String In {"LinkLabel6_LinkClicked", "LinkLabel7_LinkClicked", "lblUpdateLink_LinkClicked", "PictureBox1_Click"}
+                                                 Invoke(wizard, handler)
+                                             Next
+                                         End Sub)
 
-        Assert.Equal({addresses(0), addresses(0), addresses(1), addresses(2)}, IO.File.ReadAllLines(log).OrderBy(Function(line) line))
+        Dim addresses As String() = {"http://www.vendor.example", "http://www.vendor.example/ssp_help.php", "http://www.vendor.example/ssp_news.php"}
+        Assert.Equal({addresses(0), addresses(0), addresses(1), addresses(2)}, targets.OrderBy(Function(line) line))
+        Assert.True(wizard.Visible)
     End Sub
 
+    ''' <summary>
+    ''' Each question is answered Yes; only a newer version then opens its download address.
+    ''' </summary>
     <Theory>
     <InlineData("9.9.9.9", "New Version Available|There is a new version of the Simple SCORM Packager: Version 9.9.9.9" & vbCr & "Would you like to download this new version?")>
     <InlineData("current", Nothing)>
@@ -73,9 +59,12 @@ Public Class StartTests
             listener = StartUpdateServer(If(reply = "current", GetType(SSP.SCO).Assembly.GetName().Version.ToString(), reply))
         End If
         Dim wizard As SSP.frmWizardInterface = Nothing
+        Dim newer As Boolean = reply = "9.9.9.9"
         Try
-            Dim dialogs As List(Of String) = WithDialogs(Sub() wizard = NewWizard(), Function(dialog) DialogResult.No)
+            Dim dialogs As List(Of String) = Nothing
+            Dim targets As String() = Opened(If(newer, 1, 0), Sub() dialogs = WithDialogs(Sub() wizard = NewWizard(), Function(dialog) DialogResult.Yes))
             Assert.Equal(If(expected Is Nothing, New String() {}, {expected}), dialogs)
+            Assert.Equal(If(newer, {"http://updates.example/download.php?prog=ssp-9.9.9.9"}, New String() {}), targets)
         Finally
             If listener IsNot Nothing Then listener.Stop()
         End Try

@@ -1,8 +1,9 @@
 ' Stand-in for the vendor's update server, which can't be had here. It listens on loopback at the
 ' port it is given and answers a POST of softwareId=<product>-<version> with the newest version
-' that versions.txt beside it holds for that product (lines of product=version), or with a text
-' starting "Error" for a product that the file does not name. The program reaches it as its HTTP
-' proxy (http_proxy), so the request line carries the vendor's address and is answered all the same.
+' that versions.txt in its project folder holds for that product (lines of product=version), or
+' with a text starting "Error" for a product that the file does not name. The program reaches it
+' as its HTTP proxy (http_proxy), so the request line carries the vendor's address and is answered
+' all the same.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -12,7 +13,7 @@ Module Program
 
     Sub Main(args As String())
         Dim port As Integer = Integer.Parse(args(0))
-        Dim versionsFile As String = Path.Combine(AppContext.BaseDirectory, "versions.txt")
+        Dim versionsFile As String = Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "versions.txt")
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()
         Console.WriteLine("Update server stand-in on 127.0.0.1:" & port)
