@@ -67,15 +67,18 @@ Partial Friend Class frmWizardInterface
             Do While objSCOEnumerator.MoveNext
                 objCOU = DirectCast(objSCOEnumerator.Current, SCO)
 
-                ' sExpire and sAUDate are only replaced when the SCO supplies a value. An SCO with
-                ' a blank TimeLimitAction or PassingScore therefore reuses the previous SCO's
-                ' value, or the "C,N" and empty defaults if it is the first.
+                ' An SCO with a blank TimeLimitAction or PassingScore gets the "C,N" and empty
+                ' defaults, not the previous SCO's value.
                 If objCOU.TimeLimitAction <> "" Then
                     sExpire = g_sQuoteMark & objCOU.TimeLimitAction & g_sQuoteMark
+                Else
+                    sExpire = g_sQuoteMark & "C,N" & g_sQuoteMark
                 End If
 
                 If objCOU.PassingScore <> "" Then
                     sAUDate = g_sQuoteMark & objCOU.PassingScore & g_sQuoteMark
+                Else
+                    sAUDate = g_sQuoteMark & "" & g_sQuoteMark
                 End If
 
                 ' System_IDs start at A0, and this row, the .des row and the arrNodes entry must
@@ -352,9 +355,9 @@ Partial Friend Class frmWizardInterface
         fileExists = New FileStream(path, FileMode.OpenOrCreate, FileAccess.Write, FileShare.None)
         fileExists.Close()
 
-        ' Encoding.UTF8 makes StreamWriter write a byte-order mark when the file starts empty, as
-        ' it does after the delete in createAICCFiles.
-        objWriter = New StreamWriter(path, True, System.Text.Encoding.UTF8)
+        ' UTF-8 without a byte-order mark, so that a plain-text AICC parser reads the first
+        ' header field as it is.
+        objWriter = New StreamWriter(path, True, New System.Text.UTF8Encoding(False))
         objWriter.Write(strText)
         objWriter.Close()
         Return ""
@@ -388,7 +391,7 @@ Partial Friend Class frmWizardInterface
         sTemp = sTemp & "xsi:schemaLocation=" & g_sQuoteMark & "http://www.imsglobal.org/xsd/imsmd_rootv1p2p1 imsmd_rootv1p2p1.xsd" & g_sQuoteMark & ">" & g_sWrap
         sTemp = sTemp & "<general>" & g_sWrap
         sTemp = sTemp & "  <title>" & g_sWrap
-        ' Only the title passes through prepareTitlesForXML.
+        ' The title, description and keywords pass through prepareTitlesForXML.
         sTemp = sTemp & "     <langstring xml:lang=" & g_sQuoteMark & "x-none" & g_sQuoteMark & ">" & prepareTitlesForXML(g_sCourseTitle) & "</langstring>" & g_sWrap
         sTemp = sTemp & "  </title>" & g_sWrap
         sTemp = sTemp & "  <catalogentry>" & g_sWrap
@@ -398,7 +401,7 @@ Partial Friend Class frmWizardInterface
         sTemp = sTemp & "     </entry>" & g_sWrap
         sTemp = sTemp & "  </catalogentry>" & g_sWrap
         sTemp = sTemp & "  <description>" & g_sWrap
-        sTemp = sTemp & "     <langstring xml:lang=" & g_sQuoteMark & "x-none" & g_sQuoteMark & ">" & g_sCourseDescription & "</langstring>" & g_sWrap
+        sTemp = sTemp & "     <langstring xml:lang=" & g_sQuoteMark & "x-none" & g_sQuoteMark & ">" & prepareTitlesForXML(g_sCourseDescription) & "</langstring>" & g_sWrap
         sTemp = sTemp & "  </description>" & g_sWrap
 
         'Set the keyword structures...
@@ -424,7 +427,7 @@ Partial Friend Class frmWizardInterface
             System.Windows.Forms.Application.DoEvents()
 
             sTemp = sTemp & "            <keyword>" & g_sWrap
-            sTemp = sTemp & "     <langstring xml:lang=" & g_sQuoteMark & "x-none" & g_sQuoteMark & ">" & Trim(sTockens(I)) & "</langstring>"
+            sTemp = sTemp & "     <langstring xml:lang=" & g_sQuoteMark & "x-none" & g_sQuoteMark & ">" & prepareTitlesForXML(Trim(sTockens(I))) & "</langstring>"
             sTemp = sTemp & "            </keyword>" & g_sWrap
         Next
         sTemp = sTemp & "</general>" & g_sWrap
@@ -496,7 +499,7 @@ Partial Friend Class frmWizardInterface
         sTemp = sTemp & " </description>" & g_sWrap
         sTemp = sTemp & " <keyword>" & g_sWrap
         ' The whole keyword string is repeated here without being split.
-        sTemp = sTemp & "    <langstring xml:lang=" & g_sQuoteMark & "x-none" & g_sQuoteMark & ">" & g_sCourseKeywords & "</langstring>" & g_sWrap
+        sTemp = sTemp & "    <langstring xml:lang=" & g_sQuoteMark & "x-none" & g_sQuoteMark & ">" & prepareTitlesForXML(g_sCourseKeywords) & "</langstring>" & g_sWrap
         sTemp = sTemp & " </keyword>" & g_sWrap
         sTemp = sTemp & "</classification>" & g_sWrap
 

@@ -81,7 +81,7 @@ Partial Friend Class frmWizardInterface
         'descriptions(s)
         strWork = strWork & "  <description>" & g_sWrap
         strWork = strWork & "     <string language=" & g_sQuoteMark & sLanguage & _
-                  g_sQuoteMark & ">" & g_sCourseDescription & "</string>" & g_sWrap
+                  g_sQuoteMark & ">" & prepareTitlesForXML(g_sCourseDescription) & "</string>" & g_sWrap
         strWork = strWork & "  </description>" & g_sWrap
 
         ' keywords (coma delimited)
@@ -105,7 +105,7 @@ Partial Friend Class frmWizardInterface
             System.Windows.Forms.Application.DoEvents()
             strWork = strWork & "            <keyword>" & g_sWrap
             strWork = strWork & "     <string language=" & g_sQuoteMark & sLanguage & _
-                      g_sQuoteMark & ">" & Trim(stackArea(intDebugCounter)) & _
+                      g_sQuoteMark & ">" & prepareTitlesForXML(Trim(stackArea(intDebugCounter))) & _
                       "</string>"
             strWork = strWork & "            </keyword>" & g_sWrap
         Next intDebugCounter
@@ -182,7 +182,7 @@ Partial Friend Class frmWizardInterface
         ' The classification keyword gets the whole comma-separated list as one string, not
         ' the split values written under general.
         strWork = strWork & "    <string language=" & g_sQuoteMark & sLanguage & _
-                  g_sQuoteMark & ">" & g_sCourseKeywords & "</string>" & g_sWrap
+                  g_sQuoteMark & ">" & prepareTitlesForXML(g_sCourseKeywords) & "</string>" & g_sWrap
         strWork = strWork & " </keyword>" & g_sWrap
         strWork = strWork & "</classification>" & g_sWrap
 
@@ -400,7 +400,7 @@ Partial Friend Class frmWizardInterface
 
     ''' <summary>
     ''' SecurityElement.Escape replaces &amp;, &lt;, &gt;, " and ' with entities, so "Q&amp;A"
-    ''' is written as "Q&amp;amp;A" inside title elements.
+    ''' is written as "Q&amp;amp;A" inside title, description and keyword elements.
     ''' </summary>
     Public Function prepareTitlesForXML(ByVal str As String) As String
 

@@ -37,9 +37,9 @@ Partial Friend Class frmWizardInterface
             strFinalLblVal = Strings.Left(strText, intLen) & "..."
             lblFont = New System.Drawing.Font("Arial", 8, System.Drawing.FontStyle.Underline)
 
-            ' The label's current font is disposed before the new one replaces it, so each call
-            ' allocates exactly one new Font.
-            lblMe.Font.Dispose()
+            ' The label's own font is disposed before the new one replaces it, so each call
+            ' allocates exactly one new Font. A font still taken from the parent is left to it.
+            If lblMe.Font IsNot lblMe.Parent.Font Then lblMe.Font.Dispose()
             lblMe.Font = lblFont
             lblMe.ForeColor = System.Drawing.ColorTranslator.FromOle(&H8000000D)
             lblMe.Text = strFinalLblVal
@@ -48,7 +48,7 @@ Partial Friend Class frmWizardInterface
             lblMe.Text = strText
             lblMe.ForeColor = Drawing.Color.Black
             lblFont2 = New system.drawing.Font("Arial", 8)
-            lblMe.Font.Dispose()
+            If lblMe.Font IsNot lblMe.Parent.Font Then lblMe.Font.Dispose()
             lblMe.Font = lblFont2
             lblMe.Cursor = Cursors.Default
         End If
@@ -379,8 +379,9 @@ Partial Friend Class frmWizardInterface
 
         If strIndex = "" Then Exit Sub
 
-        ' InStr returns 0 only when the course folder text does not occur in the chosen path.
-        intLoct = InStr(1, strIndex, txtCourseDir.Text)
+        ' InStr returns 0 only when the course folder and a separator do not occur in the chosen
+        ' path, so a sibling folder whose name starts with the course folder's is refused too.
+        intLoct = InStr(1, strIndex, txtCourseDir.Text & IO.Path.DirectorySeparatorChar)
 
         If intLoct = 0 Then
             MessageBox.Show(g_global_error_path_not_in_root)
@@ -400,11 +401,13 @@ Partial Friend Class frmWizardInterface
 
         writeDebugLog("Select Index Page : " & strFileName)
 
-' A normal run also falls through to this label. With Err.Number 0, no case matches.
+' A normal run also falls through to this label. With Err.Number 0, handleError shows nothing.
 errHandler:                              ' Error-handling routine.
         Select Case Err.Number           ' Evaluate error number.
             Case 32755
                 ' User clicked Cancel button, so do nothing.
+            Case Else
+                handleError("cmdBrowseIndex_Click")
         End Select
     End Sub
 

@@ -68,7 +68,9 @@ Public Class PackageTests
         Assert.Contains("index.html", files)
         Assert.Contains("img/a.gif", files)
         Assert.Contains("pages/two.html", files)
-        Assert.Equal("Fractions & Decimals", LoadXml(course, "courseMetadata.xml").GetElementsByTagName("langstring")(0).InnerText)
+        Dim metadata As XmlDocument = LoadXml(course, "courseMetadata.xml")
+        Assert.Equal("Fractions & Decimals", metadata.GetElementsByTagName("langstring")(0).InnerText)
+        Assert.Equal("Fractions & decimals for grade <5>", metadata.SelectSingleNode("//*[local-name()='description']/*").InnerText)
 
         ' The schema files copied beside the manifest take it.
         Dim settings As New XmlReaderSettings With {.ValidationType = ValidationType.Schema}
@@ -97,7 +99,7 @@ Public Class PackageTests
         Assert.Contains("""b.html""", units(2))
         Dim descriptions As String() = IO.File.ReadAllLines(Path.Combine(course, "myCourse.des"))
         Assert.Equal(3, descriptions.Length)
-        Assert.Equal("""System_ID"",""Title"",""Description"",""Developer_ID""", descriptions(0).TrimStart(ChrW(&HFEFF)))
+        Assert.Equal("""System_ID"",""Title"",""Description"",""Developer_ID""", descriptions(0))
         Assert.Contains("""Root"",""A0"",""A1""", IO.File.ReadAllText(Path.Combine(course, "myCourse.cst")))
         Assert.Contains("Total_AUs = 2", IO.File.ReadAllText(Path.Combine(course, "myCourse.crs")))
         Assert.False(IO.File.Exists(Path.Combine(course, "imsmanifest.xml")))
@@ -108,7 +110,7 @@ Public Class PackageTests
         wizard.setVars()
         wizard.createPackage(False)
         Assert.Contains("""index.html""", IO.File.ReadAllLines(Path.Combine(course, "myCourse.au"))(1))
-        Assert.Equal({"""Block"",""Member""", """root"",""A1"""}, IO.File.ReadAllLines(Path.Combine(course, "myCourse.cst")).Select(Function(line) line.TrimStart(ChrW(&HFEFF))))
+        Assert.Equal({"""Block"",""Member""", """root"",""A1"""}, IO.File.ReadAllLines(Path.Combine(course, "myCourse.cst")))
     End Sub
 
     <Fact>
@@ -158,7 +160,7 @@ Public Class PackageTests
     Private Function CourseWizard(ByVal course As String) As SSP.frmWizardInterface
         Dim wizard As SSP.frmWizardInterface = NewWizard()
         wizard.txtCourseTitle.Text = "Fractions & Decimals"
-        wizard.txtCourseDescription.Text = "Fractions for grade five"
+        wizard.txtCourseDescription.Text = "Fractions & decimals for grade <5>"
         wizard.txtCourseKeywords.Text = "math, fractions"
         wizard.txtCourseDir.Text = course
         wizard.txtCourseIndex.Text = "index.html"

@@ -19,6 +19,11 @@ Public Class WizardTests
 
         Assert.Equal(Left(longTitle, 40) & "...", wizard.lblCTitle.Text)
         Assert.Equal({"|" & longTitle}, WithDialogs(Sub() Invoke(wizard, "lblCTitle_Click")))
+        ' A label that still takes the form's font leaves that font to the form.
+        Dim plain As New Label
+        wizard.Controls.Add(plain)
+        wizard.createLabelText(longTitle, 40, plain, "None", True)
+        Assert.True(wizard.Font.GetHeight() > 0)
         Assert.Equal("Fractions for grade five", wizard.lblCDes.Text)
         Assert.Equal("math, fractions", wizard.lblKey.Text)
         Assert.Equal("/courses/fractions", wizard.lblCRoot.Text)
