@@ -7,14 +7,6 @@ Imports System.IO
 Partial Friend Class frmWizardInterface
     Inherits System.Windows.Forms.Form
 
-    Public WithEvents Label51 As System.Windows.Forms.Label
-    Public WithEvents Label62 As System.Windows.Forms.Label
-    Public WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
-    Public WithEvents Label64 As System.Windows.Forms.Label
-    Public WithEvents Label65 As System.Windows.Forms.Label
-    Public WithEvents Label66 As System.Windows.Forms.Label
-    Public WithEvents optAICC As System.Windows.Forms.RadioButton
-
     Private Sub chkSaveAsZip_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSaveAsZip.CheckStateChanged
         If chkSaveAsZip.CheckState = System.Windows.Forms.CheckState.Checked Then
             txtZipPackageName.BackColor = Color.White
