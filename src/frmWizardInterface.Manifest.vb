@@ -25,7 +25,7 @@ Partial Friend Class frmWizardInterface
     ''' </summary>
     Public Function fillMetadataTemplate2004(ByRef strEd As String) As String
 
-        Dim intDebugCounter As Integer
+        Dim intKeyword As Integer
 
         ' For debug purposes only.
         writeDebugLog("Entering fillMetadataTemplate2004")
@@ -33,9 +33,9 @@ Partial Friend Class frmWizardInterface
         lblZipProgress.Text = g_global_create_md
 
         'replace canned header with course specific info
-        Dim stackArea(), stackArea1() As String
-        Dim stackElement As String
-        Dim stackTotal As Short
+        Dim aryKeywords() As String
+        Dim strKeywords As String
+        Dim LastKeyword As Short
         Dim sLanguage As String
         Dim strWork As String
 
@@ -85,30 +85,25 @@ Partial Friend Class frmWizardInterface
         strWork = strWork & "  </description>" & g_sWrap
 
         ' keywords (coma delimited)
-        stackElement = g_sCourseKeywords
+        strKeywords = g_sCourseKeywords
         ' Split on an empty keyword string still returns one empty element, so one empty
         ' keyword element is written. "a, b" gives two keywords, which Trim reduces to "a" and
         ' "b".
-        stackArea = Split(stackElement, ",")
-        stackArea1 = Split(stackElement, ",")
-
-        If UBound(stackArea) = 0 And UBound(stackArea1) > 0 Then
-            stackArea = Split(stackElement, ",")
-        End If
+        aryKeywords = Split(strKeywords, ",")
 
         ' CShort limits the count to 32767 separators. A longer list throws an
         ' OverflowException.
-        stackTotal = CShort(UBound(stackArea))
-        For intDebugCounter = 0 To stackTotal
+        LastKeyword = CShort(UBound(aryKeywords))
+        For intKeyword = 0 To LastKeyword
             ' DoEvents lets the form repaint the progress label while long keyword lists are
             ' built.
             System.Windows.Forms.Application.DoEvents()
             strWork = strWork & "            <keyword>" & g_sWrap
             strWork = strWork & "     <string language=" & g_sQuoteMark & sLanguage & _
-                      g_sQuoteMark & ">" & prepareTitlesForXML(Trim(stackArea(intDebugCounter))) & _
+                      g_sQuoteMark & ">" & prepareTitlesForXML(Trim(aryKeywords(intKeyword))) & _
                       "</string>"
             strWork = strWork & "            </keyword>" & g_sWrap
-        Next intDebugCounter
+        Next intKeyword
 
         strWork = strWork & "</general>" & g_sWrap
 
@@ -232,7 +227,6 @@ Partial Friend Class frmWizardInterface
     Public Function fillManifestTemplate() As String
 
         ' Purpose   : Fills manifest template with active variables
-        Dim intDebugCounter As Integer
         Dim strParameters As String
         Dim strScormType As String
         Dim strWork As String
@@ -243,7 +237,6 @@ Partial Friend Class frmWizardInterface
         ' For debug purposes only.
         writeDebugLog("Entering fillManifestTemplate")
 
-        intDebugCounter = 0
         strParameters = ""
         strTitle = ""
 
@@ -327,8 +320,6 @@ Partial Friend Class frmWizardInterface
                     End If
 
                     strWork = strWork & "         </item>" & g_sWrap
-
-                    intDebugCounter = intDebugCounter + 1
                 Loop
             Else
                 strWork = strWork & "         <item identifier =" & g_sQuoteMark & _
@@ -359,7 +350,6 @@ Partial Friend Class frmWizardInterface
         ' the resource list is built.
         System.Windows.Forms.Application.DoEvents()
         If (RadioButton2.Checked = True) Then
-            intDebugCounter = 0
             objSCOEnumerator = g_objSCOCollection.GetEnumerator()
             Do While objSCOEnumerator.MoveNext()
 
@@ -375,8 +365,6 @@ Partial Friend Class frmWizardInterface
                           URLEncode(objSCO.Href) & g_sQuoteMark & "/>" & g_sWrap
 
                 strWork = strWork & "      </resource>" & g_sWrap
-
-                intDebugCounter = intDebugCounter + 1
             Loop
         Else
             ' The single resource ref001 matches the identifierref of the single item written
@@ -431,7 +419,7 @@ Partial Friend Class frmWizardInterface
     Public Function fillManifestTemplate2004(ByRef strEd As String) As String
 
         ' Purpose   : Fills manifest template with active variables
-        Dim intDebugCounter As Integer
+        Dim intSCOIndex As Integer
         Dim strParameters As String
         Dim strScormType As String
         Dim strWork As String
@@ -442,7 +430,7 @@ Partial Friend Class frmWizardInterface
         ' For debug purposes only.
         writeDebugLog("Entering fillManifestTemplate2004")
         ' The counter starts at zero so objective IDs begin at SCO_0.
-        intDebugCounter = 0
+        intSCOIndex = 0
         strParameters = ""
         strTitle = ""
 
@@ -526,7 +514,7 @@ Partial Friend Class frmWizardInterface
                     ' count of scored SCOs, because the counter rises for every item. The
                     ' third SCO gets "SCO_2" even when the first two have no passing score.
                     strWork = strWork & "                     " & "<imsss:primaryObjective objectiveID=" & _
-                              g_sQuoteMark & "SCO_" & intDebugCounter & g_sQuoteMark & _
+                              g_sQuoteMark & "SCO_" & intSCOIndex & g_sQuoteMark & _
                               " satisfiedByMeasure=" & g_sQuoteMark & "true" & _
                               g_sQuoteMark & ">" & g_sWrap
                     ' PassingScore must be an integer string, or Convert.ToInt32 throws and
@@ -540,7 +528,7 @@ Partial Friend Class frmWizardInterface
                 End If
                 strWork = strWork & "         </item>" & g_sWrap
 
-                intDebugCounter = intDebugCounter + 1
+                intSCOIndex = intSCOIndex + 1
             Loop
         Else
 
@@ -566,7 +554,6 @@ Partial Friend Class frmWizardInterface
         System.Windows.Forms.Application.DoEvents()
 
         If (RadioButton2.Checked = True) Then
-            intDebugCounter = 0
             objSCOEnumerator = g_objSCOCollection.GetEnumerator()
             Do While objSCOEnumerator.MoveNext()
 
@@ -584,8 +571,6 @@ Partial Friend Class frmWizardInterface
                           URLEncode(objSCO.Href) & g_sQuoteMark & "/>" & g_sWrap
 
                 strWork = strWork & "      </resource>" & g_sWrap
-
-                intDebugCounter = intDebugCounter + 1
             Loop
 
         Else

@@ -22,7 +22,7 @@ Partial Friend Class frmWizardInterface
 
         Dim count As Integer = 0
 
-        Dim sAUDate As String
+        Dim sMasteryScore As String
         Dim sExpire As String
         Dim sAUCSV As String = ""
         Dim sDEVCSV As String = ""
@@ -30,7 +30,7 @@ Partial Friend Class frmWizardInterface
         Dim sCOUAUSTR As String
         Dim sNewGUID As String
 
-        Dim sTemp As String
+        Dim sMaxTime As String
 
         Dim xAU As Integer
 
@@ -55,8 +55,8 @@ Partial Friend Class frmWizardInterface
         ' These are the defaults for time limit action, mastery score and maximum time, used for
         ' every AU unless an SCO overrides the first two.
         sExpire = g_sQuoteMark & "C,N" & g_sQuoteMark
-        sAUDate = g_sQuoteMark & "" & g_sQuoteMark
-        sTemp = g_sQuoteMark & "00:00:00" & g_sQuoteMark
+        sMasteryScore = g_sQuoteMark & "" & g_sQuoteMark
+        sMaxTime = g_sQuoteMark & "00:00:00" & g_sQuoteMark
 
         ' If the collection is empty, no AU rows are written, the Root line has no members and
         ' Total_AUs is 0.
@@ -76,22 +76,20 @@ Partial Friend Class frmWizardInterface
                 End If
 
                 If objCOU.PassingScore <> "" Then
-                    sAUDate = g_sQuoteMark & objCOU.PassingScore & g_sQuoteMark
+                    sMasteryScore = g_sQuoteMark & objCOU.PassingScore & g_sQuoteMark
                 Else
-                    sAUDate = g_sQuoteMark & "" & g_sQuoteMark
+                    sMasteryScore = g_sQuoteMark & "" & g_sQuoteMark
                 End If
 
                 ' System_IDs start at A0, and this row, the .des row and the arrNodes entry must
                 ' all use the same count. For example, three SCOs give A0, A1 and A2.
-                sAUCSV = sAUCSV & g_sQuoteMark & "A" & count & g_sQuoteMark & "," & g_sQuoteMark & g_sQuoteMark & "," & g_sQuoteMark & g_sQuoteMark & "," & sTemp & "," & sExpire & "," & g_sQuoteMark & "100" & g_sQuoteMark & "," & g_sQuoteMark & "Vendor" & g_sQuoteMark & "," & g_sQuoteMark & "Vendor" & g_sQuoteMark & "," & g_sQuoteMark & objCOU.Href & g_sQuoteMark & "," & sAUDate & "," & g_sQuoteMark & "CMI=HACP" & g_sQuoteMark & "," & g_sQuoteMark & "" & g_sQuoteMark & vbCrLf
+                sAUCSV = sAUCSV & g_sQuoteMark & "A" & count & g_sQuoteMark & "," & g_sQuoteMark & g_sQuoteMark & "," & g_sQuoteMark & g_sQuoteMark & "," & sMaxTime & "," & sExpire & "," & g_sQuoteMark & "100" & g_sQuoteMark & "," & g_sQuoteMark & "Vendor" & g_sQuoteMark & "," & g_sQuoteMark & "Vendor" & g_sQuoteMark & "," & g_sQuoteMark & objCOU.Href & g_sQuoteMark & "," & sMasteryScore & "," & g_sQuoteMark & "CMI=HACP" & g_sQuoteMark & "," & g_sQuoteMark & "" & g_sQuoteMark & vbCrLf
 
                 'Description Metadata
                 'Create new CATEGORY <Course> entry in myCourse.des
-                Dim NewGuid As System.Guid
                 ' A new GUID is made on every run, so Developer_ID changes each time the files are
                 ' regenerated.
-                NewGuid = System.Guid.NewGuid()
-                sNewGUID = NewGuid.ToString
+                sNewGUID = System.Guid.NewGuid().ToString
                 sDEVCSV = sDEVCSV & g_sQuoteMark & "A" & count & g_sQuoteMark & "," & g_sQuoteMark & objCOU.Title & g_sQuoteMark & "," & g_sQuoteMark & g_sCourseDescription & g_sQuoteMark & "," & g_sQuoteMark & "{" & sNewGUID & "}" & g_sQuoteMark & vbCrLf
                 arrNodes.Add("A" & count)
 
@@ -147,11 +145,9 @@ Partial Friend Class frmWizardInterface
             ' The single-lesson case has one AU with the fixed ID A1, launched from
             ' g_sCourseIndex. It uses the default time limit action and an empty mastery score,
             ' because no SCO values are read.
-            sAUCSV = sAUCSV & g_sQuoteMark & "A1" & g_sQuoteMark & "," & g_sQuoteMark & g_sQuoteMark & "," & g_sQuoteMark & g_sQuoteMark & "," & sTemp & "," & sExpire & "," & g_sQuoteMark & "100" & g_sQuoteMark & "," & g_sQuoteMark & "Vendor" & g_sQuoteMark & "," & g_sQuoteMark & "Vendor" & g_sQuoteMark & "," & g_sQuoteMark & g_sCourseIndex & g_sQuoteMark & "," & sAUDate & "," & g_sQuoteMark & "CMI=HACP" & g_sQuoteMark & "," & g_sQuoteMark & "" & g_sQuoteMark & vbCrLf
+            sAUCSV = sAUCSV & g_sQuoteMark & "A1" & g_sQuoteMark & "," & g_sQuoteMark & g_sQuoteMark & "," & g_sQuoteMark & g_sQuoteMark & "," & sMaxTime & "," & sExpire & "," & g_sQuoteMark & "100" & g_sQuoteMark & "," & g_sQuoteMark & "Vendor" & g_sQuoteMark & "," & g_sQuoteMark & "Vendor" & g_sQuoteMark & "," & g_sQuoteMark & g_sCourseIndex & g_sQuoteMark & "," & sMasteryScore & "," & g_sQuoteMark & "CMI=HACP" & g_sQuoteMark & "," & g_sQuoteMark & "" & g_sQuoteMark & vbCrLf
             'Create new CATEGORY <Course> entry in myCourse.des
-            Dim NewGuid As System.Guid
-            NewGuid = System.Guid.NewGuid()
-            sNewGUID = NewGuid.ToString
+            sNewGUID = System.Guid.NewGuid().ToString
             sDEVCSV = sDEVCSV & g_sQuoteMark & "A1" & g_sQuoteMark & "," & g_sQuoteMark & g_sCourseTitle & g_sQuoteMark & "," & g_sQuoteMark & g_sCourseDescription & g_sQuoteMark & "," & g_sQuoteMark & "{" & sNewGUID & "}" & g_sQuoteMark & vbCrLf
 
             'Create output string of AU/block
@@ -305,7 +301,7 @@ Partial Friend Class frmWizardInterface
     Public Sub zipUp()
 
         Dim zipFile As String
-        Dim zpConfig As New zipClass
+        Dim objZip As New zipClass
 
         ' The progress label is set even when the zip box is unchecked.
         lblZipProgress.Text = g_global_creating_zip
@@ -322,20 +318,20 @@ Partial Friend Class frmWizardInterface
             End If
 
 
-            zpConfig.KickoffZipup(g_sCourseLocation, zipFile)
+            objZip.KickoffZipup(g_sCourseLocation, zipFile)
         End If
 
     End Sub
 
     Function appendToFile(ByVal path As String, ByVal strText As String) As String
 
-        Dim fileExists As FileStream
+        Dim objStream As FileStream
         Dim objWriter As StreamWriter
 
         ' Opening with FileShare.None creates a missing file and throws if another process has it
         ' open.
-        fileExists = New FileStream(path, FileMode.Append, FileAccess.Write, FileShare.None)
-        fileExists.Close()
+        objStream = New FileStream(path, FileMode.Append, FileAccess.Write, FileShare.None)
+        objStream.Close()
 
         ' ASCII encoding replaces every character outside ASCII with "?".
         objWriter = New StreamWriter(path, True, System.Text.Encoding.ASCII)
@@ -347,13 +343,13 @@ Partial Friend Class frmWizardInterface
 
     Function writeToFile(ByVal path As String, ByVal strText As String) As String
 
-        Dim fileExists As FileStream
+        Dim objStream As FileStream
         Dim objWriter As StreamWriter
 
         ' Opening with FileShare.None creates a missing file and throws if another process has it
         ' open, before anything is written.
-        fileExists = New FileStream(path, FileMode.OpenOrCreate, FileAccess.Write, FileShare.None)
-        fileExists.Close()
+        objStream = New FileStream(path, FileMode.OpenOrCreate, FileAccess.Write, FileShare.None)
+        objStream.Close()
 
         ' UTF-8 without a byte-order mark, so that a plain-text AICC parser reads the first
         ' header field as it is.
@@ -370,11 +366,9 @@ Partial Friend Class frmWizardInterface
     Function fillMetadataTemplate() As String
 
         Dim I As Integer
-        Dim sCourseTitle As String
         Dim sKeywords As String
-        Dim sTockens() As String
-        Dim sTockens2() As String
-        Dim TockenCount As Short
+        Dim sTokens() As String
+        Dim TokenCount As Short
         Dim sTemp As String
 
         '------------------------------------------------------------------------------
@@ -405,29 +399,24 @@ Partial Friend Class frmWizardInterface
         sTemp = sTemp & "  </description>" & g_sWrap
 
         'Set the keyword structures...
-        sCourseTitle = g_sCourseKeywords
+        sKeywords = g_sCourseKeywords
 
         ' Each comma-separated entry becomes one keyword element after trimming. An empty keyword
         ' string still yields one empty keyword. For example, "math, algebra" gives "math" and
         ' "algebra".
-        sTockens = Split(sCourseTitle, ",")
-        sTockens2 = Split(sCourseTitle, ",")
+        sTokens = Split(sKeywords, ",")
 
-        If UBound(sTockens) = 0 And UBound(sTockens2) > 0 Then
-            sTockens = Split(sCourseTitle, ",")
-        End If
+        ' TokenCount is a Short, so a keyword list with more than 32,768 entries overflows here.
+        TokenCount = UBound(sTokens)
 
-        ' TockenCount is a Short, so a keyword list with more than 32,768 entries overflows here.
-        TockenCount = UBound(sTockens)
-
-        For I = 0 To TockenCount
+        For I = 0 To TokenCount
 
             ' This keeps the form repainting while the loop runs; other UI events can also run
             ' during it.
             System.Windows.Forms.Application.DoEvents()
 
             sTemp = sTemp & "            <keyword>" & g_sWrap
-            sTemp = sTemp & "     <langstring xml:lang=" & g_sQuoteMark & "x-none" & g_sQuoteMark & ">" & prepareTitlesForXML(Trim(sTockens(I))) & "</langstring>"
+            sTemp = sTemp & "     <langstring xml:lang=" & g_sQuoteMark & "x-none" & g_sQuoteMark & ">" & prepareTitlesForXML(Trim(sTokens(I))) & "</langstring>"
             sTemp = sTemp & "            </keyword>" & g_sWrap
         Next
         sTemp = sTemp & "</general>" & g_sWrap
