@@ -17,15 +17,12 @@ Partial Friend Class frmWizardInterface
     ''' "C:\courses\intro\index.html" becomes "C:\courses\i...". The result is "0" only for empty
     ''' mandatory text, otherwise "1".
     ''' </summary>
-    Public Function createLabelText(ByRef strText As String, ByRef intLen As Short, ByRef lblMe As Label, ByRef strDefaultText As String, ByRef blnManditory As Boolean) As String
+    Public Function createLabelText(ByRef strText As String, ByRef intLen As Short, ByRef lblMe As Label, ByRef strDefaultText As String, ByRef blnMandatory As Boolean) As String
         'Useage: createLabelText("Long file path", 12, htmlFilesFound, "htmlFilesFound 0%>, True) updates label text to truncate text that is longer than intLen
 
-        Dim strFinalLblVal As String
-        Dim lblFont As System.Drawing.Font
-        Dim lblFont2 As System.Drawing.Font
         createLabelText = "1"
         If strText = "" Then
-            If blnManditory = True Then
+            If blnMandatory = True Then
                 lblMe.ForeColor = Drawing.Color.Red
                 createLabelText = "0"
             Else
@@ -34,22 +31,18 @@ Partial Friend Class frmWizardInterface
             lblMe.Text = strDefaultText
 
         ElseIf Len(strText) > intLen Then
-            strFinalLblVal = Strings.Left(strText, intLen) & "..."
-            lblFont = New System.Drawing.Font("Arial", 8, System.Drawing.FontStyle.Underline)
-
             ' The label's own font is disposed before the new one replaces it, so each call
             ' allocates exactly one new Font. A font still taken from the parent is left to it.
             If lblMe.Font IsNot lblMe.Parent.Font Then lblMe.Font.Dispose()
-            lblMe.Font = lblFont
+            lblMe.Font = New System.Drawing.Font("Arial", 8, System.Drawing.FontStyle.Underline)
             lblMe.ForeColor = System.Drawing.ColorTranslator.FromOle(&H8000000D)
-            lblMe.Text = strFinalLblVal
+            lblMe.Text = Strings.Left(strText, intLen) & "..."
             lblMe.Cursor = Cursors.Hand
         Else
             lblMe.Text = strText
             lblMe.ForeColor = Drawing.Color.Black
-            lblFont2 = New system.drawing.Font("Arial", 8)
             If lblMe.Font IsNot lblMe.Parent.Font Then lblMe.Font.Dispose()
-            lblMe.Font = lblFont2
+            lblMe.Font = New System.Drawing.Font("Arial", 8)
             lblMe.Cursor = Cursors.Default
         End If
     End Function
@@ -75,7 +68,7 @@ Partial Friend Class frmWizardInterface
         MessageBox.Show(g_global_what_is_SCORM_12_ed, g_global_SCORM_selection, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub LinkLabe2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         MessageBox.Show(g_global_what_is_SCORM_2_ed, g_global_SCORM_selection, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
@@ -125,15 +118,14 @@ Partial Friend Class frmWizardInterface
     Private Sub picUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picUp.Click
         Dim intOldIndex As Integer
         Dim objSelectedVal As Object
-        Dim intSlink_hrefIndx As Integer
-        Dim objSelectedValheader As Object
+        Dim objSelectedHref As Object
 
         Dim intLoop As Integer
 
-        objSelectedValheader = lstMultiSco_href.SelectedItem
+        objSelectedHref = lstMultiSco_href.SelectedItem
         lstMultiSco.SelectedIndex = lstMultiSco_href.SelectedIndex
 
-        If objSelectedValheader <> Nothing Then
+        If objSelectedHref <> Nothing Then
             objSelectedVal = lstMultiSco.SelectedItem
             intOldIndex = lstMultiSco.Items.IndexOf(objSelectedVal)
 
@@ -146,9 +138,7 @@ Partial Friend Class frmWizardInterface
                         intOldIndex = intOldIndex - 1
                         lstMultiSco.Items.Insert(intOldIndex, objSelectedVal)
                         lstMultiSco.SelectedIndex = intOldIndex
-
-                        intSlink_hrefIndx = intOldIndex
-                        lstMultiSco_href.SelectedIndex = intSlink_hrefIndx
+                        lstMultiSco_href.SelectedIndex = intOldIndex
                     End If
                 Else
                     'Do nothing
@@ -179,19 +169,18 @@ Partial Friend Class frmWizardInterface
     Private Sub picDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picDown.Click
         Dim intOldIndex As Integer
         Dim objSelectedVal As Object
-        Dim intSlink_hrefIndx As Integer
-        Dim objSelectedValheader As Object
+        Dim objSelectedHref As Object
 
         Dim intLoop As Integer
 
-        objSelectedValheader = lstMultiSco_href.SelectedItem
+        objSelectedHref = lstMultiSco_href.SelectedItem
         lstMultiSco.SelectedIndex = lstMultiSco_href.SelectedIndex
 
-        If objSelectedValheader <> Nothing Then
+        If objSelectedHref <> Nothing Then
             objSelectedVal = lstMultiSco.SelectedItem
             intOldIndex = lstMultiSco.Items.IndexOf(objSelectedVal)
 
-            If objSelectedValheader IsNot Nothing Then
+            If objSelectedHref IsNot Nothing Then
                 ' The last item cannot move down. For three items, only indexes 0 and 1 can move.
                 If lstMultiSco.SelectedIndex < lstMultiSco.Items.Count Then
                     If intOldIndex < lstMultiSco.Items.Count - 1 Then
@@ -199,9 +188,7 @@ Partial Friend Class frmWizardInterface
                         intOldIndex = intOldIndex + 1
                         lstMultiSco.Items.Insert(intOldIndex, objSelectedVal)
                         lstMultiSco.SelectedIndex = intOldIndex
-
-                        intSlink_hrefIndx = intOldIndex
-                        lstMultiSco_href.SelectedIndex = intSlink_hrefIndx
+                        lstMultiSco_href.SelectedIndex = intOldIndex
                     End If
                 Else
                     'Do nothing
@@ -336,7 +323,7 @@ Partial Friend Class frmWizardInterface
                 Return False
             End If
         Else
-            MessageBox.Show("Passing Score of '" & txtPassingScore.Text & "' is not a whole number." & Chr(13) & "Passing Score must be a number between 0 and 100.", "Invaid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Passing Score of '" & txtPassingScore.Text & "' is not a whole number." & vbCr & "Passing Score must be a number between 0 and 100.", "Invaid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End If
     End Function
@@ -363,12 +350,12 @@ Partial Friend Class frmWizardInterface
 
         On Error GoTo errHandler
 
-        Dim cmndDignSelFile As New System.Windows.Forms.OpenFileDialog
+        Dim dlgSelectFile As New System.Windows.Forms.OpenFileDialog
         Dim strIndex As String
-        Dim intLoct As Integer
+        Dim intLocation As Integer
         Dim strFileName As String
 
-        With cmndDignSelFile
+        With dlgSelectFile
             .Title = "Select Index Page"
             .InitialDirectory = txtCourseDir.Text
             .ShowDialog()
@@ -381,9 +368,9 @@ Partial Friend Class frmWizardInterface
 
         ' InStr returns 0 only when the course folder and a separator do not occur in the chosen
         ' path, so a sibling folder whose name starts with the course folder's is refused too.
-        intLoct = InStr(1, strIndex, txtCourseDir.Text & IO.Path.DirectorySeparatorChar)
+        intLocation = InStr(1, strIndex, txtCourseDir.Text & IO.Path.DirectorySeparatorChar)
 
-        If intLoct = 0 Then
+        If intLocation = 0 Then
             MessageBox.Show(g_global_error_path_not_in_root)
             Exit Sub
         End If
@@ -497,18 +484,17 @@ errHandler:                              ' Error-handling routine.
         Dim str As String = g_objSCOCollection.importSCOData(strListVal)
 
         If str = "not_found" Then
-            i = MessageBox.Show("The SCO List named " & strListVal & " was not found." & Chr(13) & "Yould you like to browse for a SCO List file?", "SCO List Not Found", MessageBoxButtons.YesNo)
+            i = MessageBox.Show("The SCO List named " & strListVal & " was not found." & vbCr & "Yould you like to browse for a SCO List file?", "SCO List Not Found", MessageBoxButtons.YesNo)
         Else
-            Dim strSelecteSCO As String = lstSCOSettings.SelectedItem
             ' The lists are filled in the collection's enumeration order, keeping ids and hrefs
             ' parallel.
-            For Each deSCO In g_objSCOCollection
+            For Each objSCO In g_objSCOCollection
 
-                lstMultiSco.Items.Add(deSCO.ActivityId)
-                lstMultiSco_href.Items.Add(deSCO.Href)
+                lstMultiSco.Items.Add(objSCO.ActivityId)
+                lstMultiSco_href.Items.Add(objSCO.Href)
 
                 If intCnt = 0 Then
-                    strFirstHref = deSCO.Href
+                    strFirstHref = objSCO.Href
                 End If
                 intCnt = intCnt + 1
             Next
@@ -623,7 +609,7 @@ errHandler:                              ' Error-handling routine.
         If blnSuccess = True Then
 
             xNodes = xmlDoc.GetElementsByTagName("course")
-            Dim blnMigration As Boolean
+            Dim blnLoadSCOList As Boolean
 
             'initialize global variables
             call initVars(False)
@@ -664,7 +650,7 @@ errHandler:                              ' Error-handling routine.
             End If
             g_sPackageType = strPackageType
 
-            blnMigration = Boolean.Parse(xNodes.Item(0).ChildNodes.Item(12).InnerText)
+            blnLoadSCOList = Boolean.Parse(xNodes.Item(0).ChildNodes.Item(12).InnerText)
 
             ' The AICC flag is the only optional setting; if it is missing or unreadable, it is
             ' treated as False.
@@ -696,7 +682,7 @@ errHandler:                              ' Error-handling routine.
             importProjectFile = True
 
             ' The page list is loaded only when child 12 parses as True.
-            If blnMigration = True Then
+            If blnLoadSCOList = True Then
                 importSCOData()
             End If
 
@@ -739,7 +725,7 @@ errHandler:                              ' Error-handling routine.
     Private Sub lnkCreateNewSSPProject_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkCreateNewSSPProject.LinkClicked
         initVars(False)
         ' InputBox returns "" on Cancel as well as on empty input, and both stop here.
-        g_sProjectName = InputBox("Enter project name." & Chr(13) & "Project name cannot contain / \ : * ? "" < > | ", "New Project:")
+        g_sProjectName = InputBox("Enter project name." & vbCr & "Project name cannot contain / \ : * ? "" < > | ", "New Project:")
 
         If g_sProjectName = "" Then
             System.Console.Write("no project name 004")
@@ -754,8 +740,6 @@ errHandler:                              ' Error-handling routine.
         Dim strProjectDirPath As String = My.Application.Info.DirectoryPath & "\data\" & g_sProjectName
 
         Try
-            Dim objSSPDataFlr As System.IO.DirectoryInfo
-
             ' An existing project folder is refused, so creating a project never writes into an
             ' existing one.
             If System.IO.Directory.Exists(strProjectDirPath) Then
@@ -765,14 +749,14 @@ errHandler:                              ' Error-handling routine.
             End If
 
             ' The folder must exist before dumpGlobalsToXML writes into it.
-            objSSPDataFlr = System.IO.Directory.CreateDirectory(strProjectDirPath)
+            System.IO.Directory.CreateDirectory(strProjectDirPath)
 
             ' Let's try dumping all of the XML variables we have defined up to this point.
             Call dumpGlobalsToXML()
         Catch ex As Exception
             ' Oops! We've got a problem.
 
-            MessageBox.Show("Project file was not created. Please make sure that " & Chr(13) & "1. Project name does not contain / \ : * ? "" < > | " & Chr(13) & "2. Your project name is in a format that can be saved as a Windows folder." & Chr(13) & "3. You have permissions to create directories in " & My.Application.Info.DirectoryPath & "\data\" & Chr(13) & Chr(13) & "Windows Specific Error: " & Chr(13) & ex.ToString, "Project File Not Created", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Project file was not created. Please make sure that " & vbCr & "1. Project name does not contain / \ : * ? "" < > | " & vbCr & "2. Your project name is in a format that can be saved as a Windows folder." & vbCr & "3. You have permissions to create directories in " & My.Application.Info.DirectoryPath & "\data\" & vbCr & vbCr & "Windows Specific Error: " & vbCr & ex.ToString, "Project File Not Created", MessageBoxButtons.OK, MessageBoxIcon.Error)
             call createImportCheckmark(False, "new_project")
             Exit Sub
         End Try

@@ -89,7 +89,7 @@ Public Class WizardTests
     Public Sub WhatIsThisExplainsEachStandard()
         Dim wizard As SSP.frmWizardInterface = NewWizard()
         Dim dialogs As List(Of String) = WithDialogs(Sub()
-                                                         For Each handler As String In {"LinkLabel1_LinkClicked", "LinkLabe2_LinkClicked", "LinkLabel3_LinkClicked", "LinkLabel4_LinkClicked", "LinkLabel8_LinkClicked"}
+                                                         For Each handler As String In {"LinkLabel1_LinkClicked", "LinkLabel2_LinkClicked", "LinkLabel3_LinkClicked", "LinkLabel4_LinkClicked", "LinkLabel8_LinkClicked"}
                                                              Invoke(wizard, handler)
                                                          Next
                                                      End Sub)
