@@ -74,7 +74,6 @@ Partial Friend Class frmWizardInterface
     Private Sub cmdBrowseRoot_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBrowseRoot.Click
 
         Dim strFolderPath As String
-        Dim openFileDialog1 As New System.Windows.Forms.OpenFileDialog
 
         strFolderPath = OpenDirectoryTV(Me, g_global_select_folder)
         ' An empty path means the folder dialog was cancelled, and the previous course folder is
@@ -286,8 +285,7 @@ Partial Friend Class frmWizardInterface
             .URL = "http://updates.example/download.php"
             .PostData = "softwareId=" & id
             ' The result of Connect is not used, and an empty response simply shows nothing.
-            If Not .Connect() Then
-            End If
+            .Connect()
             If .XMLResponse <> "" Then
                 If .XMLResponse.IndexOf("Error") <> -1 Then
                     MessageBox.Show(.XMLResponse)
@@ -408,8 +406,7 @@ Partial Friend Class frmWizardInterface
                         ' then the first character (the leading separator) is dropped. For
                         ' example, root "C:\c" and file "C:\c\img\a.gif" give "\img\a.gif", then
                         ' "img\a.gif", then "img/a.gif".
-                        Dim strRootTrunc As String = Replace(courseRootDir, "/", "\")
-                        sCurrentFile = Replace(CStr(oFile), strRootTrunc, "")
+                        sCurrentFile = Replace(CStr(oFile), sTempCourseRootDir, "")
                         sCurrentFileTrimmed = Microsoft.VisualBasic.Right(sCurrentFile, Len(sCurrentFile) - 1)
                         sResourceXML = sResourceXML _
                         & "<file href = " & g_sQuoteMark & URLEncode(sCurrentFileTrimmed) & g_sQuoteMark & "/>" & g_sWrap
@@ -431,8 +428,7 @@ Partial Friend Class frmWizardInterface
                         For Each oFile In oFiles
                             Application.DoEvents()
 
-                            Dim strRootTrunc As String = Replace(courseRootDir, "/", "\")
-                            sCurrentFile = Replace(CStr(oFile), strRootTrunc, "")
+                            sCurrentFile = Replace(CStr(oFile), sTempCourseRootDir, "")
                             sCurrentFileTrimmed = Microsoft.VisualBasic.Right(sCurrentFile, Len(sCurrentFile) - 1)
                             sResourceXML = sResourceXML _
                             & "<file href = " & g_sQuoteMark & URLEncode(sCurrentFileTrimmed) & g_sQuoteMark & "/>" & g_sWrap

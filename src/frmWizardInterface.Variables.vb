@@ -10,7 +10,7 @@ Partial Friend Class frmWizardInterface
 
         If blnInitialLoad Then
             g_sWrap = vbCrLf
-            g_sQuoteMark = Chr(34)
+            g_sQuoteMark = ControlChars.Quote
 
             g_button_next = "Next >"
             g_button_back = "< Back"

@@ -135,7 +135,7 @@ Partial Friend Class frmWizardInterface
     Private g_sQuoteMark As String
 
     Private g_global_continue_message As String
-    Private g_global_complete_mesage As String
+    Private g_global_complete_message As String
 
     ''' <summary>
     ''' These button and message strings start as Nothing. Assigning Nothing to a control's Text
