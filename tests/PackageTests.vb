@@ -1,8 +1,8 @@
 Imports System.Xml
 
 ''' <summary>
-''' J10 verify the manifest, J11 packaging options, J13 make the package, on course folders that
-''' the tests make.
+''' Verifying the manifest, packaging options and making the package, on course folders that the
+''' tests make.
 ''' </summary>
 Public Class PackageTests
 

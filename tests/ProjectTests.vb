@@ -1,6 +1,5 @@
 ''' <summary>
-''' J4 create a project, J5 manage projects, J8 the page list, J9 SCO attributes, J14 saving as
-''' the wizard moves.
+''' Creating and managing projects, the page list, SCO attributes and saving as the wizard moves.
 ''' </summary>
 Public Class ProjectTests
 

@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Net.Sockets
 
 ''' <summary>
-''' J1 start, J2 welcome links, J3 update check, J15 debug log, J16 lightbox, J17 error messages.
+''' Start, welcome links, update check, debug log, lightbox and error messages.
 ''' </summary>
 Public Class StartTests
 

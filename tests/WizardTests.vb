@@ -1,5 +1,5 @@
 ''' <summary>
-''' J6 standard, J7 course information, J8 course folder and index page, J12 confirmation, and the
+''' The standard, course information, course folder and index page, the confirmation, and the
 ''' set-up that initVars and setVars do.
 ''' </summary>
 Public Class WizardTests
